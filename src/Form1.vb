@@ -25,7 +25,7 @@ Public Class Form1
 
         Loop
         ' The file must be closed before the radio buttons are set. Checking one of them runs
-        ' yyy(), which reopens 選択.txt for output.
+        ' 選択保存(), which reopens 選択.txt for output.
         FileClose()
         If r = 1 Then
 
@@ -232,15 +232,15 @@ Public Class Form1
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         y = 1
-        yyy()
+        選択保存()
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         y = 2
-        yyy()
+        選択保存()
 
     End Sub
-    Private Sub yyy()
+    Private Sub 選択保存()
         ' Output mode truncates the file, so it only ever holds the latest format choice.
         FileOpen(3, "選択.txt", OpenMode.Output)
         PrintLine(3, y)
