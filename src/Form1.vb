@@ -1,10 +1,10 @@
 Public Class Form1
     Dim flag(10) As Long
     Dim 補正 As Long
-    Dim f, x, y, z, d, a As Long
+    Dim x, y, z, a As Long
     Dim 元(10), 武(10), r As Long
     Dim co As String
-    Dim 出力(100), 武器(100), 上(10), 選択 As String
+    Dim 出力(100), 武器(100), 上(10) As String
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FileOpen(1, "上昇値.txt", OpenMode.Input)
 
@@ -41,7 +41,6 @@ Public Class Form1
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
-        f = 1
         com()
     End Sub
     Private Sub com()
@@ -158,8 +157,6 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         TextBox2.Text = ""
-        武器(100) = 武器(flag(1))
-
 
         上(1) = TextBox1.Text
         ' In the continuous format, input such as "1213141516" is cut into two-character slices at
@@ -248,12 +245,10 @@ Public Class Form1
     End Sub
 
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
-        Dim selected = ComboBox2.Text
-
 
         ' R5 uses the stored values unchanged, and each rank step shifts them by 3. With no rank
         ' chosen the offset stays 0.
-        Select Case selected
+        Select Case ComboBox2.Text
             Case "R6"
                 補正 = 3
             Case "R5"
